@@ -1,0 +1,9 @@
+Namespace Battleship
+Partial Class MainFrm
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows Form Designer generated code"
+
+#End Region
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Battleship
+Partial Class MainFrm
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace
