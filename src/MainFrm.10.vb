@@ -392,7 +392,7 @@ Partial Public Class MainFrm
 
     End Sub
 
-    Private Sub MainFrm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub MainFrm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' This writes all user settings, including BestOf, back to storage.
         My.Settings.Save()
     End Sub

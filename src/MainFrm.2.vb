@@ -8,7 +8,7 @@ Partial Public Class MainFrm
     ''' are set below, so any handler that checks FormIsStartingUp can tell these changes come from
     ''' start-up.
     ''' </summary>
-    Private Sub MainFrm_Load(sender As Object, e As EventArgs)
+    Private Sub MainFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
         'disable Form_load handler
         FormIsStartingUp = True
 
