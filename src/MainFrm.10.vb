@@ -455,7 +455,7 @@ Partial Public Class MainFrm
     ''' through CInt, which throws on non-numeric input and rounds halves to even, so "2.5" gives 2
     ''' and "3.5" gives 4.
     ''' </summary>
-    Private Sub cmb_bestof_TextChanged(sender As Object, e As EventArgs) Handles cmb_bestof.TextChanged
+    Private Sub cmb_bestof_TextChanged(sender As Object, e As EventArgs) Handles cmb_bestof.TextChanged, cmb_bestof.SelectedIndexChanged
         If cmb_bestof.Text <> "" Then
             NumberOfGames = CInt(cmb_bestof.Text)
 

@@ -13,11 +13,15 @@ Partial Public Class MainFrm
         FormIsStartingUp = True
 
         'set the crosshair cursor
-        Dim cluebmp As New Bitmap(graphics.pb_crosshair31.Image)
-        ' GetHicon turns the crosshair bitmap into an icon handle, and the cursor is built from
-        ' that handle, so the pointer shows the same image as pb_crosshair31.
+        Dim cluebmp As New Bitmap(graphics.pb_crosshair31.Image, 32, 32)
+        ' GetHicon turns the crosshair bitmap into an icon, and the cursor is read from that icon's
+        ' file image, so the pointer shows the same image as pb_crosshair31. Mono's X11 driver
+        ' takes no icon handle as a cursor, and a cursor image only 32 pixels wide.
         Dim uIcon1 As Icon = Icon.FromHandle(cluebmp.GetHicon)
-        CrossHairCursor = New Cursor(uIcon1.Handle)
+        Dim cursorFile As New MemoryStream
+        uIcon1.Save(cursorFile)
+        cursorFile.Position = 0
+        CrossHairCursor = New Cursor(cursorFile)
 
         'Load settings
         LogDir = System.IO.Path.Combine(My.Application.Info.DirectoryPath, "log")

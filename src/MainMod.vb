@@ -493,7 +493,7 @@ Module MainMod
             Else
                 ' vessel in cell
                 Dim Msg As String = ""
-                If CurrentPlayer = 0 Then
+                If Vessels(InxVessel).Owner = 0 Then
                     Msg = "Owner:  Human Player" & vbNewLine
                 Else
                     Msg = "Owner:  Compueter Opponent" & vbNewLine
@@ -538,6 +538,8 @@ Module MainMod
                     MainFrm.focuskader.Location = New Point(0, 0)
                     MainFrm.focuskader.BackColor = Color.Transparent
                     MainFrm.focuskader.BringToFront()
+                    ' The frame only marks the cell: disabled, it lets the press through to the cell.
+                    MainFrm.focuskader.Enabled = False
                     MainFrm.focuskader.Visible = True
                 End If
             End If
