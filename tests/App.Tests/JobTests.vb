@@ -115,12 +115,7 @@ Public Class JobTests
     Public Sub SinkingTheLastVesselWinsTheRoundAndThePcStartsTheNext()
         Dim frm = StartedGame()
         NumberOfGames = 3
-        For slot = 0 To 12
-            Vessels(slot).Hit = True
-        Next
-        MarkAsSunk(0)
-        MarkAsSunk(5)
-        MarkAsSunk(9)
+        SinkAllButTheLastPart(0)
 
         AnswerNextBox(DialogResult.OK)
         Press(CellOf(13))
@@ -138,12 +133,7 @@ Public Class JobTests
     Public Sub ThePcWinningTheLastRoundEndsTheMatchAndShowsItsFleet()
         Dim frm = StartedGame()
         NumberOfGames = 1
-        For slot = 14 To 26
-            Vessels(slot).Hit = True
-        Next
-        MarkAsSunk(14)
-        MarkAsSunk(19)
-        MarkAsSunk(23)
+        SinkAllButTheLastPart(14)
         CurrentPlayer = 1
         PCHotzone = {New PCMoverecord With {.Cell = CellOf(27)}}
 

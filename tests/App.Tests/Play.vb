@@ -73,6 +73,19 @@ Friend Module Play
         Return frm
     End Function
 
+    ''' <summary>
+    ''' Leaves one side's fleet (slots first to first + 13) one shot from sunk: carrier, battleship
+    ''' and submarine sunk, the patrol boat's first part hit and its last part, first + 13, not.
+    ''' </summary>
+    Friend Sub SinkAllButTheLastPart(first As Integer)
+        For slot = first To first + 12
+            Vessels(slot).Hit = True
+        Next
+        MarkAsSunk(first)
+        MarkAsSunk(first + 5)
+        MarkAsSunk(first + 9)
+    End Sub
+
     Friend Function StartedGame() As MainFrm
         Dim frm = NewGameWithFleet()
         CurrentPlayer = 0

@@ -27,12 +27,7 @@ Public Class RuleTests
     Public Sub ARoundIsWonOnlyWhenEveryOpponentVesselIsSunk()
         NewGameWithFleet()
         CurrentPlayer = 0
-        For slot = 0 To 12
-            Vessels(slot).Hit = True
-        Next
-        MarkAsSunk(0)
-        MarkAsSunk(5)
-        MarkAsSunk(9)
+        SinkAllButTheLastPart(0)
 
         Assert.False(Check4Win())
 
