@@ -646,6 +646,8 @@ Module Init
         initSM()
         initPA()
         InitPCMoves()
+        ' As in a new round, the computer must not aim at cells of the old fleet.
+        PCHotzone = Nothing
 
 
     End Sub

@@ -22,11 +22,13 @@ Public Class JobTests
         GameStage = "Idle"
         Score0 = 2
         Round = 3
+        PCHotzone = {New PCMoverecord With {.Cell = Cells("L").First}}
 
         frm.btn_new_game.PerformClick()
 
         Assert.Equal("Setup", GameStage)
         Assert.Equal(1, Round)
+        Assert.Null(PCHotzone)
         Assert.Equal("0", frm.txt_you.Text)
         Assert.Contains("Round 1", frm.lst_log.Items.Cast(Of String))
         Assert.Equal(14, Cells("R").Count(Function(pb) pb.Tag <> ""))
