@@ -70,6 +70,18 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub StartGivesThePcTheFirstShotWhenItBeginsTheRound()
+        Dim frm = NewGameWithFleet()
+        CurrentPlayer = 1
+
+        frm.btn_start.PerformClick()
+
+        Assert.Equal(99, PCMoves.Length)
+        Assert.Equal(0, CurrentPlayer)
+        Assert.Equal("Running", GameStage)
+    End Sub
+
+    <Fact>
     Public Sub ShotsCountOnlyInARunningGameOnThePlayersTurn()
         NewGameWithFleet()
         Dim target = CellOf(0)
