@@ -16,7 +16,7 @@ Partial Public Class MainFrm
         Dim cluebmp As New Bitmap(graphics.pb_crosshair31.Image, 32, 32)
         ' GetHicon turns the crosshair bitmap into an icon, and the cursor is read from that icon's
         ' file image, so the pointer shows the same image as pb_crosshair31. Mono's X11 driver
-        ' takes no icon handle as a cursor, and a cursor image only 32 pixels wide.
+        ' takes no icon handle as a cursor, and reads a cursor image only when it is 32 pixels wide.
         Dim uIcon1 As Icon = Icon.FromHandle(cluebmp.GetHicon)
         Dim cursorFile As New MemoryStream
         uIcon1.Save(cursorFile)

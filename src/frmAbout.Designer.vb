@@ -35,7 +35,6 @@ Partial Class frmAbout
         '
         'btn_ok
         '
-        Me.btn_ok.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btn_ok.Location = New System.Drawing.Point(237, 112)
         Me.btn_ok.Name = "btn_ok"
         Me.btn_ok.Size = New System.Drawing.Size(75, 25)

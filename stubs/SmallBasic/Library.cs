@@ -6,7 +6,7 @@ namespace Microsoft.SmallBasic.Library
 {
     public static class Array
     {
-        public static Primitive ContainsValue(Primitive array, Primitive value) => array.HoldsValue(value) ? "True" : "False";
+        public static Primitive ContainsValue(Primitive array, Primitive value) => Primitive.FromBoolean(array.HoldsValue(value));
     }
 
     public static class Math
@@ -44,6 +44,7 @@ namespace Microsoft.SmallBasic.Library
 
 namespace Microsoft.SmallBasic.Library.Internal
 {
+    /// <summary>The console needs no setting up before the program, nor closing after it.</summary>
     public static class SmallBasicApplication
     {
         public static void BeginProgram()

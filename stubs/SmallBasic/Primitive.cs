@@ -2,6 +2,7 @@
 // A value is text, a number written as text, or an array of values keyed by text.
 using System.Collections.Generic;
 using System.Globalization;
+using System.Linq;
 
 namespace Microsoft.SmallBasic.Library
 {
@@ -20,7 +21,7 @@ namespace Microsoft.SmallBasic.Library
 
         public static implicit operator Primitive(decimal number) => new Primitive(number.ToString(CultureInfo.InvariantCulture), null);
 
-        private static Primitive FromBoolean(bool value) => value ? "True" : "False";
+        internal static Primitive FromBoolean(bool value) => value ? "True" : "False";
 
         private bool TryGetNumber(out decimal number) =>
             decimal.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, out number);
@@ -69,20 +70,6 @@ namespace Microsoft.SmallBasic.Library
             return new Primitive(null, items);
         }
 
-        internal bool HoldsValue(Primitive value)
-        {
-            if (items == null)
-            {
-                return false;
-            }
-            foreach (var item in items.Values)
-            {
-                if (ConvertToBoolean(item == value))
-                {
-                    return true;
-                }
-            }
-            return false;
-        }
+        internal bool HoldsValue(Primitive value) => items != null && items.Values.Any(item => ConvertToBoolean(item == value));
     }
 }
