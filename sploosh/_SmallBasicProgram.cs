@@ -62,21 +62,21 @@ internal sealed class _SmallBasicProgram
 			}
 			shots = shots - 1;
 			iterations = iterations + 1;
-			if (Primitive.ConvertToBoolean(shots == 0))
-			{
-				TextWindow.WriteLine("");
-				TextWindow.WriteLine("");
-				TextWindow.WriteLine("You ran out of shots!!!  The Squids Win");
-				break;
-			}
-			// The win check runs after the shot is spent, so a ninth hit on the last shot is
-			// reported as a loss.
+			// The win check runs before the out-of-shots check, so a ninth hit on the last shot
+			// still wins.
 			if (Primitive.ConvertToBoolean(hits == 9))
 			{
 				TextWindow.WriteLine("");
 				TextWindow.WriteLine("");
 				TextWindow.WriteLine("You destroyed all of the Squids.");
 				TextWindow.WriteLine("You Won");
+				break;
+			}
+			if (Primitive.ConvertToBoolean(shots == 0))
+			{
+				TextWindow.WriteLine("");
+				TextWindow.WriteLine("");
+				TextWindow.WriteLine("You ran out of shots!!!  The Squids Win");
 				break;
 			}
 		}
