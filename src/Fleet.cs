@@ -51,9 +51,9 @@ namespace Battleship
             {
                 throw new BattleshipException($"INVALID COMMAND ({command})");
             }
-            // This is a substring test, so "AB" or an empty part also passes; only the first
-            // character is used later.
-            if (!"ABST".Contains(p[0]))
+            // This is a substring test, so "AB" also passes; only the first character is used
+            // later, and an empty part has none.
+            if (p[0].Length == 0 || !"ABST".Contains(p[0]))
             {
                 throw new BattleshipException($"INVALID SHIP TYPE ({p[0]})");
             }
@@ -61,11 +61,9 @@ namespace Battleship
             {
                 throw new BattleshipException($"INVALID PLACE ({p[1]})");
             }
-            // Throws a plain Exception, not BattleshipException, so a catch on BattleshipException
-            // alone won't see it.
-            if (!"HV".Contains(p[2]))
+            if (p[2].Length == 0 || !"HV".Contains(p[2]))
             {
-                throw new Exception($"INVALID SHIP ORIENTATION ({p[2]})");
+                throw new BattleshipException($"INVALID SHIP ORIENTATION ({p[2]})");
             }
         }
         /// <summary>
