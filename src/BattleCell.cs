@@ -20,6 +20,7 @@ namespace Battleship
         {
             var pen = new Pen(Color.Gray);
             canvas.DrawRectangle(pen, this.X, this.Y, this.Size, this.Size);
+            pen.Dispose();
         }
 
         private void PaintAsFailed()
@@ -28,6 +29,7 @@ namespace Battleship
             // Circle inset by a sixth on each side; with Size 30 it is a 20-pixel circle starting
             // at X+5, Y+5.
             canvas.FillEllipse(brush, this.X + Size / 6, this.Y + Size / 6, Size * 2 / 3, Size * 2 / 3);
+            brush.Dispose();
         }
 
         private void PaintAsDamaged()
@@ -35,6 +37,7 @@ namespace Battleship
             var pen = new Pen(Color.Red, 2);
             canvas.DrawLine(pen, this.X, this.Y, this.X + Size, this.Y + Size);
             canvas.DrawLine(pen, this.X, this.Y + Size, this.X + Size, this.Y);
+            pen.Dispose();
         }
 
         private void PaintAsDestroyed()
@@ -44,6 +47,7 @@ namespace Battleship
             canvas.DrawRectangle(pen, this.X, this.Y, Size, Size);
             canvas.DrawLine(pen, this.X, this.Y, this.X + Size, this.Y + Size);
             canvas.DrawLine(pen, this.X, this.Y + Size, this.X + Size, this.Y);
+            pen.Dispose();
         }
 
         /// <summary>
