@@ -114,11 +114,11 @@ Module MainMod
                 Msg = "The PC opponent has won this game!"
         End Select
         MainFrm.lst_log.Items.Clear()
+        ' "Idle" makes DoEnemyClick ignore further clicks, also those that DoEvents hands on.
+        GameStage = "Idle"
         Application.DoEvents()
         Info("Game Over. " & Msg)
-        MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Game Over")
-        ' "Idle" makes DoEnemyClick ignore further clicks.
-        GameStage = "Idle"
+        MsgBox(Msg, MsgBoxStyle.Information, "Game Over")
         MainFrm.Timer.Enabled = False
 
     End Sub

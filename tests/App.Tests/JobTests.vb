@@ -150,6 +150,23 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub WinningTheLastRoundEndsTheMatchOnceThoughThePressCameTwice()
+        Dim frm = StartedGame()
+        NumberOfGames = 1
+        SinkAllButTheLastPart(0)
+        ' The second press of a double-click waits while the first is handled.
+        frm.BeginInvoke(Sub() Press(CellOf(13)))
+
+        Dim answering = AnswerNextBox(DialogResult.OK, every:=True)
+        Press(CellOf(13))
+        answering.Stop()
+
+        Assert.Equal("Game Over", Caption)
+        Assert.Equal("1", frm.txt_you.Text)
+        Assert.Equal("Idle", GameStage)
+    End Sub
+
+    <Fact>
     Public Sub BestOfSetsTheNumberOfRoundsAndSavesIt()
         Dim frm = Form()
 

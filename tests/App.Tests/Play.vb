@@ -18,9 +18,10 @@ Friend Module Play
 
     ''' <summary>
     ''' Answers the next modal box (MsgBox, InputBox or About) with result, as a user would, and
-    ''' keeps its caption and message.
+    ''' keeps its caption and message; with every, each box after it too, until the returned timer
+    ''' is stopped.
     ''' </summary>
-    Friend Sub AnswerNextBox(result As DialogResult)
+    Friend Function AnswerNextBox(result As DialogResult, Optional every As Boolean = False) As Timer
         Caption = Nothing
         Message = Nothing
         Dim ticker As New Timer With {.Interval = 100}
@@ -28,7 +29,7 @@ Friend Module Play
             Sub()
                 For Each box As Form In Application.OpenForms
                     If box.Modal Then
-                        ticker.Stop()
+                        If Not every Then ticker.Stop()
                         Caption = box.Text
                         Dim text = box.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                         If text IsNot Nothing Then Message = text.GetValue(box)
@@ -38,7 +39,8 @@ Friend Module Play
                 Next
             End Sub
         ticker.Start()
-    End Sub
+        Return ticker
+    End Function
 
     ''' <summary>The image that graphics holds under name.</summary>
     Friend Function Art(name As String) As Image
