@@ -1,6 +1,0 @@
-Namespace Battleship
-Partial Class MainFrm
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace

@@ -1,9 +1,0 @@
-Namespace Battleship
-Partial Class MainFrm
-    Inherits System.Windows.Forms.Form
-
-#Region "Windows Form Designer generated code"
-
-#End Region
-End Class
-End Namespace
