@@ -445,7 +445,7 @@ Partial Public Class MainFrm
     End Sub
 
 
-    Private Sub AboutScrabbleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutScrabbleToolStripMenuItem.Click
+    Private Sub AboutBattleshipToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutBattleshipToolStripMenuItem.Click
         frmAbout.ShowDialog()
     End Sub
 

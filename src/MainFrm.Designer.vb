@@ -12,7 +12,7 @@ Partial Class MainFrm
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutScrabbleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutBattleshipToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents pb_RA02 As System.Windows.Forms.PictureBox
     Friend WithEvents pb_RA03 As System.Windows.Forms.PictureBox
     Friend WithEvents pb_RA04 As System.Windows.Forms.PictureBox

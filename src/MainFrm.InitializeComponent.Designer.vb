@@ -2,6 +2,8 @@ Namespace Battleship
 Partial Class MainFrm
     Inherits System.Windows.Forms.Form
 
+#Region "Windows Form Designer generated code"
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -15,7 +17,7 @@ Partial Class MainFrm
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutScrabbleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutBattleshipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.pb_RA02 = New System.Windows.Forms.PictureBox()
         Me.pb_RA03 = New System.Windows.Forms.PictureBox()
         Me.pb_RA04 = New System.Windows.Forms.PictureBox()
@@ -494,16 +496,16 @@ Partial Class MainFrm
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutScrabbleToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutBattleshipToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'AboutScrabbleToolStripMenuItem
+        'AboutBattleshipToolStripMenuItem
         '
-        Me.AboutScrabbleToolStripMenuItem.Name = "AboutScrabbleToolStripMenuItem"
-        Me.AboutScrabbleToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
-        Me.AboutScrabbleToolStripMenuItem.Text = "About Battleship..."
+        Me.AboutBattleshipToolStripMenuItem.Name = "AboutBattleshipToolStripMenuItem"
+        Me.AboutBattleshipToolStripMenuItem.Size = New System.Drawing.Size(171, 22)
+        Me.AboutBattleshipToolStripMenuItem.Text = "About Battleship..."
         '
         'pb_RA02
         '
@@ -3449,5 +3451,6 @@ Partial Class MainFrm
 
     End Sub
 
+#End Region
 End Class
 End Namespace

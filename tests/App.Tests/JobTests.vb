@@ -223,7 +223,7 @@ Public Class JobTests
     Public Sub AboutOpensAndOkClosesIt()
         AnswerNextBox(DialogResult.OK)
 
-        Form.AboutScrabbleToolStripMenuItem.PerformClick()
+        Form.AboutBattleshipToolStripMenuItem.PerformClick()
 
         Assert.StartsWith("About ", Caption)
     End Sub
