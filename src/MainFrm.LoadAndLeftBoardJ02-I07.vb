@@ -58,10 +58,9 @@ Partial Public Class MainFrm
     ''' debug symbols are available.
     ''' </summary>
     Public Function GetErrorLineNumber(ByRef ex As Exception) As String
-        Dim stackTrace As New Diagnostics.StackTrace(True)
         ' This trace is built from ex rather than from the current call stack, so frame 0 is the
         ' throw site and not this method.
-        stackTrace = New Diagnostics.StackTrace(ex, True)
+        Dim stackTrace As New Diagnostics.StackTrace(ex, True)
         GetErrorLineNumber = "Error at Line: " & stackTrace.GetFrame(0).GetFileLineNumber().ToString
     End Function
 

@@ -18,7 +18,7 @@ Module MainMod
         If GameStage <> "Running" Or CurrentPlayer = 1 Then Exit Sub
         Dim pb As PictureBox = sender
         Dim Msg As String = ""
-        Dim Seagullpb As PictureBox = Nothing
+        Dim Hitpb As PictureBox = Nothing
         Dim Obj As String
         Dim InxVessel As Integer = -1
         Obj = Right(pb.Name, 3)
@@ -73,8 +73,8 @@ Module MainMod
                 Info(Msg)
                 ' A part that is hit but not sunk shows the vessel's picture named with "_hit"
                 ' appended, taken from the graphics form.
-                Seagullpb = CType(graphics.Controls(Vessels(InxVessel).Picture & "_hit"), PictureBox)
-                pb.Image = Seagullpb.Image
+                Hitpb = CType(graphics.Controls(Vessels(InxVessel).Picture & "_hit"), PictureBox)
+                pb.Image = Hitpb.Image
             End If
         End If
         If Check4Win() Then
@@ -282,7 +282,7 @@ Module MainMod
         If Debugrun Then WriteLog("[DoComputerMove] start")
         Dim PCMoves_ As PCMoverecord() = Nothing
         Dim pb As PictureBox = Nothing
-        Dim Seagullpb As PictureBox = Nothing
+        Dim Hitpb As PictureBox = Nothing
         Dim Msg As String = ""
         Dim Obj As String = ""
         Dim count As Integer = 0
@@ -354,8 +354,8 @@ Module MainMod
             Else ' not the part that makes it sink
                 Msg &= "Your missile hit a " & Vessels(Inx).VesselType & vbNewLine
                 Info(Msg)
-                Seagullpb = CType(graphics.Controls(Vessels(Inx).Picture & "_hit"), PictureBox)
-                pb.Image = Seagullpb.Image
+                Hitpb = CType(graphics.Controls(Vessels(Inx).Picture & "_hit"), PictureBox)
+                pb.Image = Hitpb.Image
                 ' The hotzone is filled only when it is empty. A hit on another vessel while one
                 ' is being chased therefore does not replace the queued cells.
                 If IsNothing(PCHotzone) Then VulPCHotzone(Inx)
@@ -670,17 +670,11 @@ Module MainMod
             Dim delta As Long
             Dim T As Integer
             T = 25
-            Dim counter As Integer = 25
             MainFrm.pb_crosshair.BringToFront()
             Dim beginX As Long = MainFrm.pb_crosshair.Location.X
             Dim beginY As Long = MainFrm.pb_crosshair.Location.Y
             Dim eindX As Long = Bestemming.Location.X
             Dim eindY As Long = Bestemming.Location.Y
-
-            beginX = MainFrm.pb_crosshair.Location.X
-            beginY = MainFrm.pb_crosshair.Location.Y
-            eindX = Bestemming.Location.X
-            eindY = Bestemming.Location.Y
 
             ' On the same row it moves 5 px per step along X. Otherwise it moves 10 px per step
             ' along Y, with X advanced in proportion.
@@ -711,13 +705,13 @@ Module MainMod
                 End If
                 ' X advance per pixel of Y. For example, from (100,50) to (160,110) gives 60 / 60
                 ' = 1, so X moves 10 px with each 10 px step.
-                Step_ = CDbl((eindX - beginX) / Math.Abs(beginY - eindY))
+                Step_ = (eindX - beginX) / Math.Abs(beginY - eindY)
                 X = beginX
                 For Y = beginY To eindY Step delta
                     X = X + Step_ * Math.Abs(delta)
                     MainFrm.pb_crosshair.Location = New Point(X, Y)
                     System.Windows.Forms.Application.DoEvents()
-                    Thread.Sleep(counter)
+                    Thread.Sleep(T)
                     MainFrm.pb_crosshair.BringToFront()
                 Next Y
                 MainFrm.pb_crosshair.Left = Bestemming.Left
@@ -739,8 +733,7 @@ Module MainMod
         End Try
     End Sub
     Public Function GetErrorLineNumber(ByRef ex As Exception) As String
-        Dim trace As New System.Diagnostics.StackTrace(True)
-        trace = New System.Diagnostics.StackTrace(ex, True)
+        Dim trace As New System.Diagnostics.StackTrace(ex, True)
         ' Line number of the frame that threw; it is 0 when no debug symbols are available.
         Return "Error at Line: " + trace.GetFrame(0).GetFileLineNumber().ToString()
     End Function
